@@ -740,6 +740,26 @@ Public Class QuareRexHandler
         Return testId
     End Function
 
+    ''' <summary>
+    ''' The sample_id of the dt_sample row, in the target row's DataSet, with the EDD row's
+    ''' sys_sample_code; -1 where there is none.
+    ''' </summary>
+    Public Function GetSampleId(ByVal eddRow As DataRow, ByVal targetRow As DataRow) As Integer
+        Dim samples() As DataRow = targetRow.Table.DataSet.Tables("dt_sample").Select(String.Format("sys_sample_code = '{0}'", eddRow("sys_sample_code").ToString.Replace("'", "''")))
+        If samples.Length = 0 Then Return -1
+        Return CInt(samples(0)("sample_id"))
+    End Function
+
+    'Alternate key of dt_test
+    Private Structure TestAlternateKey
+        Public sample_id As Integer
+        Public analytic_method As String
+        Public analysis_date As Date
+        Public fraction As String
+        Public column_number As String
+        Public test_type As String
+    End Structure
+
     Public Function conditional_LatLong(ByVal eddRow As DataRow) As Boolean
         ' True when at least one of latitude or longitude is populated.
         Return (Not (eddRow.IsNull("latitude") AndAlso eddRow.IsNull("longitude")))
