@@ -53,7 +53,7 @@ Public Class QuareRexHandler
 
     Public Overrides Sub AddDataHandlers(ByRef Efd As EarthSoft.EDP.EddFormatDefinition)
         _efd = Efd
-        EZEDD = Efd.Tables(0)
+        EZEDD = Efd.Tables("QuareRex")
 
         Flow = Efd.Tables("Flow")
         FlowMeasurement = Efd.Tables("Flow Measurement")
@@ -197,9 +197,9 @@ Public Class QuareRexHandler
             Dim width As Double
 
             For Each current As DataRow In rows
-                ' Culvert groups keep their loaded interval_flow. For every other method,
-                ' interval_flow is recomputed on each load, replacing any entered value.
-                If Not flow_method.ToLower.Contains("culvert") Then
+                ' Culvert and volumetric groups keep their loaded interval_flow. For every other
+                ' method, interval_flow is recomputed on each load, replacing any entered value.
+                If Not flow_method.ToLower.Contains("culvert") AndAlso Not flow_method.ToLower.Contains("volumetric") Then
                     If Not current.IsNull("interval") AndAlso Double.TryParse(current("interval").ToString, interval) AndAlso Not current.IsNull("velocity") AndAlso Double.TryParse(current("velocity").ToString, velocity) AndAlso Not current.IsNull("depth") AndAlso Double.TryParse(current("depth").ToString, depth) Then
                         ' For example, interval 2, velocity 1.5 and depth 0.5 give an interval
                         ' flow of 1.5.
@@ -388,7 +388,7 @@ Public Class QuareRexHandler
                                         f("remark") = remarkCurrent
                                     End If
                                 Else
-                                    Dim remarkCheck As String = String.Format("EDP calculated instant_flow = {0} {1}", flowCulvert, flowUnit & "3/s")
+                                    Dim remarkCheck As String = String.Format("EDP calculated instant_flow = {0} {1}", flowCulvert, f("depth_unit").ToString & "3/s")
                                     If remarkCurrent.Length + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                                         If remarkCurrent.Length > 0 Then
                                             remarkCurrent &= "; "
