@@ -675,6 +675,7 @@ Public Class QuareRexHandler
             ' This method is called once for each of the three tables that are added for a single test
             ' we overwrite these each time....
             Dim properties As System.Data.PropertyCollection = targetRow.Table.DataSet.Tables("dt_test").Columns("test_surrogate_key").ExtendedProperties
+            If properties("next") Is Nothing Then Return -1
             Dim result As Integer = CInt(properties("next"))
             Select Case targetRow.Table.TableName.ToLower
                 Case "dt_test"
@@ -685,8 +686,8 @@ Public Class QuareRexHandler
             Return result
 
         Catch ex As Exception
-            ' Any failure, such as a missing "next" property or a value that CInt cannot convert,
-            ' returns -1 instead of throwing.
+            ' Any failure, such as a value that CInt cannot convert, returns -1 instead of throwing,
+            ' as a missing "next" property does above.
             Return -1
         End Try
     End Function
