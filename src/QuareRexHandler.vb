@@ -147,7 +147,7 @@ Public Class QuareRexHandler
                 Dim remarkCheck As String = "EDP populated instant_flow"
                 ' The note is added only if it fits the column's defined length and is not already
                 ' present, so repeated loads do not duplicate it.
-                If remarkCurrent.Length + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
+                If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                     If remarkCurrent.Length > 0 Then
                         remarkCurrent &= "; "
                     End If
@@ -344,7 +344,7 @@ Public Class QuareRexHandler
                             f("instant_flow") = Math.Round(v, 3)
                             f("instant_flow_unit") = flowUnit
                             Dim remarkCheck As String = "EDP populated instant_flow"
-                            If remarkCurrent.Length + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
+                            If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                                 If remarkCurrent.Length > 0 Then
                                     remarkCurrent &= "; "
                                 End If
@@ -353,7 +353,7 @@ Public Class QuareRexHandler
                             End If
                         Else
                             Dim remarkCheck As String = String.Format("EDP calculated instant_flow = {0} {1}", Math.Round(v, 3), flowUnit)
-                            If remarkCurrent.Length + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
+                            If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                                 If remarkCurrent.Length > 0 Then
                                     remarkCurrent &= "; "
                                 End If
@@ -380,7 +380,7 @@ Public Class QuareRexHandler
                                     f("instant_flow") = flowCulvert
                                     f("instant_flow_unit") = f("depth_unit").ToString & "3/s"
                                     Dim remarkCheck As String = "EDP populated instant_flow"
-                                    If remarkCurrent.Length + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
+                                    If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                                         If remarkCurrent.Length > 0 Then
                                             remarkCurrent &= "; "
                                         End If
@@ -389,7 +389,7 @@ Public Class QuareRexHandler
                                     End If
                                 Else
                                     Dim remarkCheck As String = String.Format("EDP calculated instant_flow = {0} {1}", flowCulvert, f("depth_unit").ToString & "3/s")
-                                    If remarkCurrent.Length + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
+                                    If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                                         If remarkCurrent.Length > 0 Then
                                             remarkCurrent &= "; "
                                         End If
@@ -407,7 +407,7 @@ Public Class QuareRexHandler
                             f("velocity") = Math.Round(sumV / rows.Length, 3)
                             f("velocity_unit") = velocityUnit
                             Dim remarkCheck As String = "EDP populated velocity"
-                            If remarkCurrent.Length + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
+                            If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                                 If remarkCurrent.Length > 0 Then
                                     remarkCurrent &= "; "
                                 End If
@@ -416,7 +416,7 @@ Public Class QuareRexHandler
                             End If
                         Else
                             Dim remarkCheck As String = String.Format("EDP calculated velocity = {0} {1}", Math.Round(sumV / rows.Length, 3), velocityUnit)
-                            If remarkCurrent.Length + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
+                            If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                                 If remarkCurrent.Length > 0 Then
                                     remarkCurrent &= "; "
                                 End If
