@@ -183,7 +183,8 @@ Public Class QuareRexHandler
             Dim flow_method As String = rows(0)("flow_method").ToString
             Dim velocityUnit As String = rows(0)("velocity_unit").ToString
             ' This reference unit is read before the loop rewrites interval_flow_unit, so it is
-            ' the first row's loaded value, not the recomputed one.
+            ' the first row's loaded value. Where that is blank, the loop takes the first
+            ' recomputed unit instead.
             Dim flowUnit As String = rows(0)("interval_flow_unit").ToString
             Dim has_Errors_F As Boolean = False
             Dim has_Errors_V As Boolean = False
@@ -208,6 +209,7 @@ Public Class QuareRexHandler
                         ' unit plus "/s". For example, "ft", "ft/s" and "ft" give "ft3/s".
                         If Not current.IsNull("interval_unit") AndAlso Not current.IsNull("velocity_unit") AndAlso Not current.IsNull("depth_unit") AndAlso current("interval_unit").ToString.ToLower = current("depth_unit").ToString.ToLower AndAlso current("interval_unit").ToString.ToLower & "/s" = current("velocity_unit").ToString.ToLower Then
                             current("interval_flow_unit") = current("interval_unit").ToString & "3/s"
+                            If flowUnit.Length = 0 Then flowUnit = current("interval_flow_unit").ToString
                         Else
                             current("interval_flow_unit") = "Units do not match."
                         End If
@@ -296,7 +298,7 @@ Public Class QuareRexHandler
                             err_F = String.Format("Could not calculate flow total because one or more values is not numeric: '{0}'", current("interval_flow").ToString)
                         End If
 
-                    ElseIf flow_method.ToLower.Contains("culvert") AndAlso Not hasF Then
+                    ElseIf flow_method.ToLower.Contains("culvert") OrElse hasF Then
                         has_Errors_F = True
                         err_F = "Could not calculate flow total because one or more rows are missing interval_flow"
                     End If
@@ -337,12 +339,12 @@ Public Class QuareRexHandler
                         f("flow_method") = flow_method
                     End If
 
-                    If hasF Then
+                    If hasF AndAlso Not has_Errors_F Then
                         ' An entered instant_flow is never overwritten. The calculated value is
                         ' only recorded in remark for comparison.
                         If f.IsNull("instant_flow") Then
                             f("instant_flow") = Math.Round(v, 3)
-                            f("instant_flow_unit") = flowUnit
+                            f("instant_flow_unit") = If(flow_method.ToLower.Contains("volumetric"), flowUnit & "/" & rows(0)("interval_unit").ToString, flowUnit)
                             Dim remarkCheck As String = "EDP populated instant_flow"
                             If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                                 If remarkCurrent.Length > 0 Then
@@ -352,7 +354,7 @@ Public Class QuareRexHandler
                                 f("remark") = remarkCurrent
                             End If
                         Else
-                            Dim remarkCheck As String = String.Format("EDP calculated instant_flow = {0} {1}", Math.Round(v, 3), flowUnit)
+                            Dim remarkCheck As String = String.Format("EDP calculated instant_flow = {0} {1}", Math.Round(v, 3), If(flow_method.ToLower.Contains("volumetric"), flowUnit & "/" & rows(0)("interval_unit").ToString, flowUnit))
                             If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                                 If remarkCurrent.Length > 0 Then
                                     remarkCurrent &= "; "
@@ -363,7 +365,7 @@ Public Class QuareRexHandler
                         End If
                     End If
 
-                    If hasV Then
+                    If hasV AndAlso Not has_Errors_V Then
                         If flow_method.ToLower.Contains("culvert") Then
                             'Calculate instant_flow for culverts using triangle calculations
                             If Not f.IsNull("depth") AndAlso Not f.IsNull("width") AndAlso Double.TryParse(f("depth"), depth) AndAlso Double.TryParse(f("width"), width) Then

@@ -67,17 +67,45 @@ Public Class FlowMeasurementLoadTests
     End Sub
 
     <Fact>
+    Public Sub AnExistingFlowRowTakesOnlyTheAggregateWithoutErrors()
+        Dim host As New Host(Conversions & " insert into rt_unit_conversion_factor values ('yd3/s', 'm3/s', 0.764555);")
+        Dim flow As EddTable = host.Efd.Tables("Flow")
+        Dim measurement As EddTable = host.Efd.Tables("Flow Measurement")
+        host.Load(flow, {
+            Line(flow, "location_code=RIVER-6", "sys_sample_code=RIVER-6_20260502"),
+            Line(flow, "location_code=RIVER-7", "sys_sample_code=RIVER-7_20260502")})
+        host.Load(measurement, {
+            Measure(measurement, "RIVER-6", "velocity-area", "station=1", "interval=2", "interval_unit=m", "velocity=0.5", "velocity_unit=m/s", "depth=0.4", "depth_unit=m"),
+            Measure(measurement, "RIVER-6", "velocity-area", "station=2", "interval=2", "interval_unit=m", "velocity=1", "velocity_unit=m/s"),
+            Measure(measurement, "RIVER-7", "velocity-area", "station=1", "interval=2", "interval_unit=m", "velocity=0.5", "velocity_unit=m/s", "depth=0.4", "depth_unit=m"),
+            Measure(measurement, "RIVER-7", "velocity-area", "station=2", "interval=2", "interval_unit=yd", "velocity=0.5", "velocity_unit=yd/s", "depth=0.4", "depth_unit=yd")})
+
+        ' The first rows leave interval_flow_unit blank: the total takes the first recomputed unit.
+        Dim noDepth As DataRow = flow.Rows(0)
+        Assert.Equal({"", "", "0.75", "m/s", "EDP populated velocity"}, Cells(noDepth, "instant_flow", "instant_flow_unit", "velocity", "velocity_unit", "remark"))
+        Dim yards As DataRow = flow.Rows(1)
+        Assert.Equal({"0.706", "m3/s", "", "", "EDP populated instant_flow"}, Cells(yards, "instant_flow", "instant_flow_unit", "velocity", "velocity_unit", "remark"))
+    End Sub
+
+    <Fact>
     Public Sub VolumetricGroupsKeepTheirVolumesAndAverageTheRates()
         Dim host As New Host("")
+        Dim flow As EddTable = host.Efd.Tables("Flow")
         Dim measurement As EddTable = host.Efd.Tables("Flow Measurement")
+        host.Load(flow, {Line(flow, "location_code=CREEK-6", "sys_sample_code=CREEK-6_20260502")})
         host.Load(measurement, {
             Measure(measurement, "CREEK-4", "volumetric", "station=1", "interval=20", "interval_unit=s", "interval_flow=10", "interval_flow_unit=L"),
-            Measure(measurement, "CREEK-4", "volumetric", "station=2", "interval=25", "interval_unit=s", "interval_flow=10", "interval_flow_unit=L")})
+            Measure(measurement, "CREEK-4", "volumetric", "station=2", "interval=25", "interval_unit=s", "interval_flow=10", "interval_flow_unit=L"),
+            Measure(measurement, "CREEK-5", "volumetric", "station=1", "interval=20", "interval_unit=s", "interval_flow=10", "interval_flow_unit=L"),
+            Measure(measurement, "CREEK-5", "volumetric", "station=2", "interval=25", "interval_unit=s"),
+            Measure(measurement, "CREEK-6", "volumetric", "station=1", "interval=20", "interval_unit=s", "interval_flow=10", "interval_flow_unit=L")})
 
-        Assert.Equal({"10", "10"}, Column(measurement, "interval_flow"))
-        Dim made As DataRow = host.Efd.Tables("Flow").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({"10", "10", "10", "", "10"}, Column(measurement, "interval_flow"))
+        Dim made As DataRow = flow.Select("location_code = 'CREEK-4'").Single()
         Assert.Equal({"0.45", "L/s", "EDP populated instant_flow"}, Cells(made, "instant_flow", "instant_flow_unit", "remark"))
         Assert.True(made.IsNull("velocity"))
+        Assert.Equal("Could not calculate flow total because one or more rows are missing interval_flow", flow.Select("location_code = 'CREEK-5'").Single()("instant_flow").ToString)
+        Assert.Equal({"0.5", "L/s"}, Cells(flow.Rows(0), "instant_flow", "instant_flow_unit"))
     End Sub
 
     <Fact>
@@ -92,7 +120,9 @@ Public Class FlowMeasurementLoadTests
             Measure(measurement, "CULVERT-1", "culvert", "station=1", "velocity=1.2", "velocity_unit=m/s"),
             Measure(measurement, "CULVERT-1", "culvert", "station=2", "velocity=1.0", "velocity_unit=m/s"),
             Measure(measurement, "CULVERT-2", "culvert", "station=1", "velocity=1.2", "velocity_unit=m/s", "interval_flow=0.9", "interval_flow_unit=m3/s"),
-            Measure(measurement, "CULVERT-2", "culvert", "station=2", "velocity=1.0", "velocity_unit=m/s", "interval_flow=0.8", "interval_flow_unit=m3/s")})
+            Measure(measurement, "CULVERT-2", "culvert", "station=2", "velocity=1.0", "velocity_unit=m/s", "interval_flow=0.8", "interval_flow_unit=m3/s"),
+            Measure(measurement, "CULVERT-3", "culvert", "station=1", "velocity=1.2", "velocity_unit=m/s", "interval_flow=0.9", "interval_flow_unit=m3/s"),
+            Measure(measurement, "CULVERT-3", "culvert", "station=2", "velocity=1.0", "velocity_unit=m/s")})
 
         Dim filled As DataRow = flow.Rows(0)
         Assert.Equal({"culvert", "1.728", "m3/s", "1.1", "m/s"}, Cells(filled, "flow_method", "instant_flow", "instant_flow_unit", "velocity", "velocity_unit"))
@@ -101,6 +131,8 @@ Public Class FlowMeasurementLoadTests
         Assert.Equal({"1.5", "1"}, Cells(entered, "instant_flow", "velocity"))
         Assert.Equal("EDP calculated instant_flow = 1.7 m3/s; EDP calculated instant_flow = 1.728 m3/s; EDP calculated velocity = 1.1 m/s", entered("remark").ToString)
         Assert.Equal("0.9", measurement.Rows(2)("interval_flow").ToString)
+        Dim oneMissing As DataRow = flow.Select("location_code = 'CULVERT-3'").Single()
+        Assert.Equal({"Could not calculate flow total because one or more rows are missing interval_flow", "1.1"}, Cells(oneMissing, "instant_flow", "velocity"))
     End Sub
 
     <Fact>
