@@ -342,9 +342,10 @@ Public Class QuareRexHandler
                     If hasF AndAlso Not has_Errors_F Then
                         ' An entered instant_flow is never overwritten. The calculated value is
                         ' only recorded in remark for comparison.
+                        Dim instantFlowUnit As String = If(flow_method.ToLower.Contains("volumetric"), flowUnit & "/" & rows(0)("interval_unit").ToString, flowUnit)
                         If f.IsNull("instant_flow") Then
                             f("instant_flow") = Math.Round(v, 3)
-                            f("instant_flow_unit") = If(flow_method.ToLower.Contains("volumetric"), flowUnit & "/" & rows(0)("interval_unit").ToString, flowUnit)
+                            f("instant_flow_unit") = instantFlowUnit
                             Dim remarkCheck As String = "EDP populated instant_flow"
                             If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                                 If remarkCurrent.Length > 0 Then
@@ -354,7 +355,7 @@ Public Class QuareRexHandler
                                 f("remark") = remarkCurrent
                             End If
                         Else
-                            Dim remarkCheck As String = String.Format("EDP calculated instant_flow = {0} {1}", Math.Round(v, 3), If(flow_method.ToLower.Contains("volumetric"), flowUnit & "/" & rows(0)("interval_unit").ToString, flowUnit))
+                            Dim remarkCheck As String = String.Format("EDP calculated instant_flow = {0} {1}", Math.Round(v, 3), instantFlowUnit)
                             If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                                 If remarkCurrent.Length > 0 Then
                                     remarkCurrent &= "; "
