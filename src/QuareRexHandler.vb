@@ -13,14 +13,13 @@ Public Class QuareRexHandler
 
     Public Sub New()
         'Lookup table to assist with resolving survey_observ_id
-        surveyObserv.Columns.Add("subfacility_code", "STRING".GetType)
-        surveyObserv.Columns.Add("survey_type", "STRING".GetType)
-        ' Column types are taken from sample values: String, DateTime and Int32. survey_date keys
-        ' compare including the time part.
-        surveyObserv.Columns.Add("survey_date", Date.Now.GetType)
-        surveyObserv.Columns.Add("category", "STRING".GetType)
-        surveyObserv.Columns.Add("observ_number", "STRING".GetType)
-        surveyObserv.Columns.Add("survey_observ_id", Integer.MaxValue.GetType)
+        surveyObserv.Columns.Add("subfacility_code", GetType(String))
+        surveyObserv.Columns.Add("survey_type", GetType(String))
+        ' survey_date keys compare including the time part.
+        surveyObserv.Columns.Add("survey_date", GetType(Date))
+        surveyObserv.Columns.Add("category", GetType(String))
+        surveyObserv.Columns.Add("observ_number", GetType(String))
+        surveyObserv.Columns.Add("survey_observ_id", GetType(Integer))
         surveyObserv.PrimaryKey = {surveyObserv.Columns("subfacility_code"), surveyObserv.Columns("survey_type"), surveyObserv.Columns("survey_date"), surveyObserv.Columns("category"), surveyObserv.Columns("observ_number")}
         surveyObserv.Columns("category").AllowDBNull = True
     End Sub
@@ -74,7 +73,7 @@ Public Class QuareRexHandler
         Dim db As New DataSet
         Dim i As Double
         Dim gauge As Double
-        Dim remarkLimit As Integer = CType(CType(Flow, DataTable).Columns("remark"), EarthSoft.EDP.EddColumn).DefinedLength
+        Dim remarkLimit As Integer = CType(Flow.Columns("remark"), EarthSoft.EDP.EddColumn).DefinedLength
         For Each row As DataRow In table.Rows
             ' Rows that already have instant_flow, including an earlier error message, are
             ' skipped, so entered values are never replaced.
@@ -160,7 +159,7 @@ Public Class QuareRexHandler
 
     'Properly populate Flow table instant_flow, depth, velocity based on Flow Measurement table if EDP is loading Flow table
     Private Sub AfterFlowMeasureLoad(ByVal table As EddTable)
-        If CType(Flow, DataTable).Rows.Count = 0 Then
+        If Flow.Rows.Count = 0 Then
             'EDP may not correctly and revert the state of FlowMeasurement so always force call InitializeLoad for these associated tables or EDP may not iterate through all rows.
             Flow.InitializeLoad()
             Flow.FinalizeLoad()
@@ -168,14 +167,14 @@ Public Class QuareRexHandler
 
         'Iterate through sys_sample_codes using the FlowMeasurement table because the Flow table may have null sys_sample_code
         Dim codes As New List(Of String)
-        For Each row As DataRow In CType(table, DataTable).Rows
+        For Each row As DataRow In table.Rows
             If IsCommentRow(row) OrElse row.IsNull("sys_sample_code") OrElse codes.Contains(row("sys_sample_code").ToString) Then Continue For
             codes.Add(row("sys_sample_code").ToString)
         Next
 
-        Dim remarkLimit As Integer = CType(CType(Flow, DataTable).Columns("remark"), EarthSoft.EDP.EddColumn).DefinedLength
+        Dim remarkLimit As Integer = CType(Flow.Columns("remark"), EarthSoft.EDP.EddColumn).DefinedLength
         For Each code As String In codes
-            Dim rows() As DataRow = CType(table, DataTable).Select(String.Format("sys_sample_code = '{0}'", code.Replace("'", "''")))
+            Dim rows() As DataRow = table.Select(String.Format("sys_sample_code = '{0}'", code.Replace("'", "''")))
             Dim sumV As Double = 0
             Dim sumF As Double = 0
             ' The first row of the group sets the reference flow method and units. Every other row
@@ -308,7 +307,7 @@ Public Class QuareRexHandler
 
 
             'Find current Flow record
-            Dim flowRows() As DataRow = CType(Flow, DataTable).Select(String.Format("sys_sample_code = '{0}' and (flow_method = '{1}' or flow_method is null or len('{1}')=0)", code.Replace("'", "''"), flow_method.Replace("'", "''")))
+            Dim flowRows() As DataRow = Flow.Select(String.Format("sys_sample_code = '{0}' and (flow_method = '{1}' or flow_method is null or len('{1}')=0)", code.Replace("'", "''"), flow_method.Replace("'", "''")))
             'Check for blank flow_method as well because EDP's validation rule may not populate the Flow.flow_method
             Dim f As DataRow = Nothing
             ' Only the first non-comment match is updated. Further matching Flow rows are left as
@@ -432,7 +431,7 @@ Public Class QuareRexHandler
             Else
                 ' With no matching Flow row, a new one is built from the group's first measurement
                 ' row.
-                Dim r As DataRow = CType(Flow, DataTable).NewRow
+                Dim r As DataRow = Flow.NewRow
                 r("measurement_start_date") = rows(0)("measurement_date_time")
                 r("location_code") = rows(0)("location_code")
                 r("sys_sample_code") = code
@@ -470,7 +469,7 @@ Public Class QuareRexHandler
                 End If
 
 
-                CType(Flow, DataTable).Rows.Add(r)
+                Flow.Rows.Add(r)
             End If
 
         Next
