@@ -42,8 +42,7 @@ Public Class QuareRexHandler
             Case EddErrors.ERR01
                 Return "Parent sample code is required for the associated sample type."
             Case EddErrors.ERR02
-                ' In this handler, ERR02 is the survey field rule raised by ERR03. The numeric
-                ' result check uses the base ERR67.
+                ' In this handler, ERR02 is the survey field rule. The numeric result check uses the base ERR67.
                 Return "If subfacility_code, survey_type, survey_date, category or observ_number is populated then the others (except category) are required."
             Case Else
                 Return MyBase.ErrorMessage(err)
@@ -481,9 +480,9 @@ Public Class QuareRexHandler
             Case "sample_type_code", "parent_sample_code"
                 ERR01(e)
             Case "result_value"
-                ERR02(e)
+                ERR67(e)
             Case "subfacility_code", "survey_type", "survey_date", "category", "observ_number"
-                ERR03(e)
+                ERR02(e)
         End Select
     End Sub
 
@@ -517,7 +516,7 @@ Public Class QuareRexHandler
         RemoveError(e.Row, e.Row.Table.Columns("parent_sample_code"), EddErrors.ERR01)
     End Sub
 
-    Friend Sub ERR02(ByVal e As DataColumnChangeEventArgs)
+    Friend Sub ERR67(ByVal e As DataColumnChangeEventArgs)
         Dim row As DataRow = e.Row
         Dim d As Double
         ' Blank values and comment rows pass. Any other text that Double.TryParse rejects is
@@ -529,7 +528,7 @@ Public Class QuareRexHandler
         End If
     End Sub
 
-    Friend Sub ERR03(ByVal e As DataColumnChangeEventArgs)
+    Friend Sub ERR02(ByVal e As DataColumnChangeEventArgs)
         ' This check runs only for rows of the table named "QuareRex".
         If Not e.Row.Table.TableName = "QuareRex" Then Exit Sub
         Dim row As DataRow = e.Row
@@ -587,7 +586,7 @@ Public Class QuareRexHandler
                 ' that cell is refreshed.
                 edp.AfterCellUpdate(sender, e.Cell.Row.Cells.Item("parent_sample_code"))
             Case "subfacility_code", "survey_type", "survey_date", "category", "observ_number"
-                ' ERR03 can add or clear errors on any of the four required cells, so all of them
+                ' ERR02 can add or clear errors on any of the four required cells, so all of them
                 ' are redisplayed. Category never receives an error.
                 edp.AfterCellUpdate(sender, e.Cell.Row.Cells.Item("subfacility_code"))
                 edp.AfterCellUpdate(sender, e.Cell.Row.Cells.Item("survey_type"))
