@@ -70,7 +70,6 @@ Public Class QuareRexHandler
         ' dt_flow.
         If _efd.package.Connection Is Nothing Then Return
         Dim db As New DataSet
-        Dim i As Double
         Dim gauge As Double
         Dim remarkLimit As Integer = CType(Flow.Columns("remark"), EarthSoft.EDP.EddColumn).DefinedLength
         For Each row As DataRow In table.Rows
@@ -91,8 +90,7 @@ Public Class QuareRexHandler
                         ' With an intercept, Q = A·(gauge − C)^B. For example, A = 3, C = 1, B = 2
                         ' and gauge = 3 give 3·2² = 12. If the gauge is below C and B is
                         ' fractional, ^ yields NaN.
-                        i = flowCoeff(loc_code).A * ((gauge - flowCoeff(loc_code).Intercept_C) ^ flowCoeff(loc_code).B)
-                        row("instant_flow") = Math.Round(i, 3)
+                        row("instant_flow") = Math.Round(flowCoeff(loc_code).A * ((gauge - flowCoeff(loc_code).Intercept_C) ^ flowCoeff(loc_code).B), 3)
                         ' The flow unit is the gauge unit cubed per second. For example, "ft"
                         ' becomes "ft3/s".
                         row("instant_flow_unit") = row("gauge_unit").ToString & "3/s"
@@ -101,8 +99,7 @@ Public Class QuareRexHandler
                         ' (gauge/A)^(1/B), computed through logs. For example, A = 2, B = 0.5 and
                         ' gauge = 4 give (log 4 − log 2)/0.5 = 0.602, so Q = 4. The gauge and A
                         ' must be positive for Log10 to be finite.
-                        i = 10 ^ ((Math.Log10(gauge) - Math.Log10(flowCoeff(loc_code).A)) / flowCoeff(loc_code).B)
-                        row("instant_flow") = Math.Round(i, 3)
+                        row("instant_flow") = Math.Round(10 ^ ((Math.Log10(gauge) - Math.Log10(flowCoeff(loc_code).A)) / flowCoeff(loc_code).B), 3)
                         row("instant_flow_unit") = row("gauge_unit").ToString & "3/s"
                     End If
 
@@ -126,14 +123,12 @@ Public Class QuareRexHandler
                             ' Coefficients are cached per location, so later rows of the same
                             ' location skip the query.
                             flowCoeff.Add(loc_code, New Coefficients(a, b))
-                            i = 10 ^ ((Math.Log10(gauge) - Math.Log10(a)) / b)
-                            row("instant_flow") = Math.Round(i, 3)
+                            row("instant_flow") = Math.Round(10 ^ ((Math.Log10(gauge) - Math.Log10(a)) / b), 3)
                             row("instant_flow_unit") = row("gauge_unit").ToString & "3/s"
                         Else
                             Dim c As Double = db.Tables(0).Rows(0)("y_intercept_c")
                             flowCoeff.Add(loc_code, New Coefficients(a, b, c))
-                            i = a * ((gauge - c) ^ b)
-                            row("instant_flow") = Math.Round(i, 3)
+                            row("instant_flow") = Math.Round(a * ((gauge - c) ^ b), 3)
                             row("instant_flow_unit") = row("gauge_unit").ToString & "3/s"
                         End If
                     End If
@@ -318,15 +313,15 @@ Public Class QuareRexHandler
                 End If
             Next
 
-            Dim v As Double
+            Dim instantFlow As Double
             ' When the group's flow_method is blank, volumetric is detected from the matched Flow
             ' row's method instead.
             If flow_method.ToLower.Contains("volumetric") OrElse (flow_method.Length = 0 AndAlso flowRows.Length > 0 AndAlso flowRows(0)("flow_method").ToString.ToLower.Contains("volumetric")) Then
                 ' For example, rates 0.4, 0.6 and 0.5 on three rows give 0.5. Non-volumetric
                 ' interval flows are summed instead, which would give 1.5.
-                v = sumF / rows.Length 'Average flow total for each Flow Measurement row
+                instantFlow = sumF / rows.Length 'Average flow total for each Flow Measurement row
             Else
-                v = sumF
+                instantFlow = sumF
             End If
 
             If Not f Is Nothing Then
@@ -342,7 +337,7 @@ Public Class QuareRexHandler
                         ' only recorded in remark for comparison.
                         Dim instantFlowUnit As String = If(flow_method.ToLower.Contains("volumetric"), flowUnit & "/" & rows(0)("interval_unit").ToString, flowUnit)
                         If f.IsNull("instant_flow") Then
-                            f("instant_flow") = Math.Round(v, 3)
+                            f("instant_flow") = Math.Round(instantFlow, 3)
                             f("instant_flow_unit") = instantFlowUnit
                             Dim remarkCheck As String = "EDP populated instant_flow"
                             If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
@@ -353,7 +348,7 @@ Public Class QuareRexHandler
                                 f("remark") = remarkCurrent
                             End If
                         Else
-                            Dim remarkCheck As String = String.Format("EDP calculated instant_flow = {0} {1}", Math.Round(v, 3), instantFlowUnit)
+                            Dim remarkCheck As String = String.Format("EDP calculated instant_flow = {0} {1}", Math.Round(instantFlow, 3), instantFlowUnit)
                             If remarkCurrent.Length + If(remarkCurrent.Length > 0, "; ".Length, 0) + remarkCheck.Length <= remarkLimit AndAlso Not remarkCurrent.Contains(remarkCheck) Then
                                 If remarkCurrent.Length > 0 Then
                                     remarkCurrent &= "; "
@@ -438,7 +433,7 @@ Public Class QuareRexHandler
 
                 If hasF Then
                     If Not has_Errors_F Then
-                        r("instant_flow") = Math.Round(v, 3)
+                        r("instant_flow") = Math.Round(instantFlow, 3)
                         If flow_method.ToLower.Contains("volumetric") Then
                             ' For example, flow unit "L" and interval unit "s" give "L/s".
                             r("instant_flow_unit") = flowUnit & "/" & rows(0)("interval_unit").ToString
