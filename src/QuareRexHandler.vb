@@ -694,35 +694,35 @@ Public Class QuareRexHandler
 
     Public Function GetTestID(ByVal eddRow As DataRow, ByVal targetRow As DataRow) As Integer
         'Reuse the last alternate key and test id between calls
-        Static key As TestAlternateKey
+        Static lastKey As TestAlternateKey
         Static testId As Integer
-        Dim key2 As TestAlternateKey
+        Dim currentKey As TestAlternateKey
 
-        key2.sample_id = GetSampleId(eddRow, targetRow)
-        key2.analytic_method = eddRow("Lab_Anl_Method_Name").ToString()
-        key2.analysis_date = GetAnalysisDate(eddRow)
-        key2.fraction = eddRow("Total_or_Dissolved").ToString()
-        key2.column_number = "NA" ' NOT IN EZEDD ?
-        key2.test_type = "INITIAL" ' NOT IN EZEDD ?
+        currentKey.sample_id = GetSampleId(eddRow, targetRow)
+        currentKey.analytic_method = eddRow("Lab_Anl_Method_Name").ToString()
+        currentKey.analysis_date = GetAnalysisDate(eddRow)
+        currentKey.fraction = eddRow("Total_or_Dissolved").ToString()
+        currentKey.column_number = "NA" ' NOT IN EZEDD ?
+        currentKey.test_type = "INITIAL" ' NOT IN EZEDD ?
 
         ' The last key and test id are kept between calls, so consecutive rows with the same key
         ' skip the DataView filter.
-        If (Not key.Equals(key2)) Then
-            key = key2
+        If (Not lastKey.Equals(currentKey)) Then
+            lastKey = currentKey
 
             Dim searchstring As New System.Text.StringBuilder(255)
-            searchstring.Append("sample_id = '" + CStr(key2.sample_id) + "' AND analytic_method = '" + key2.analytic_method.Replace("'", "''") + "' ")
-            If (Not key2.analysis_date.Equals(Date.MinValue)) Then
-                searchstring.Append(" AND analysis_date = #" + key2.analysis_date.ToString("yyyy-MM-dd HH:mm:ss") + "# ")
+            searchstring.Append("sample_id = '" + CStr(currentKey.sample_id) + "' AND analytic_method = '" + currentKey.analytic_method.Replace("'", "''") + "' ")
+            If (Not currentKey.analysis_date.Equals(Date.MinValue)) Then
+                searchstring.Append(" AND analysis_date = #" + currentKey.analysis_date.ToString("yyyy-MM-dd HH:mm:ss") + "# ")
             End If
-            If (key2.fraction.Length > 0) Then
-                searchstring.Append(" AND fraction = '" + key2.fraction.Replace("'", "''") + "' ")
+            If (currentKey.fraction.Length > 0) Then
+                searchstring.Append(" AND fraction = '" + currentKey.fraction.Replace("'", "''") + "' ")
             End If
-            If (key2.column_number.Length > 0) Then
-                searchstring.Append(" AND column_number = '" + key2.column_number.Replace("'", "''") + "' ")
+            If (currentKey.column_number.Length > 0) Then
+                searchstring.Append(" AND column_number = '" + currentKey.column_number.Replace("'", "''") + "' ")
             End If
-            If (key2.test_type.Length > 0) Then
-                searchstring.Append(" AND test_type = '" + key2.test_type.Replace("'", "''") + "' ")
+            If (currentKey.test_type.Length > 0) Then
+                searchstring.Append(" AND test_type = '" + currentKey.test_type.Replace("'", "''") + "' ")
             End If
             Dim searchview As DataView = targetRow.Table.DataSet.Tables("dt_test").DefaultView
             ' Setting RowFilter changes dt_test's DefaultView for every other user of that view.
