@@ -1,4 +1,4 @@
-' Job 4: instant_flow from the gauge and the location's rating coefficients, when Flow is loaded.
+' instant_flow from the gauge and the location's rating coefficients, when Flow is loaded.
 Public Class FlowLoadTests
     Private Const Coefficients As String = "insert into dt_flow values (1, 'CREEK-1', '2025-01-01', 2.5, 1.8, 0.2), (1, 'CREEK-1', '2026-01-01', 3, 2, 1), (1, 'CREEK-2', '2026-01-01', 2, 0.5, null), (2, 'CREEK-3', '2026-01-01', 1, 1, null);"
     Private Const Curve As String = "flow_method=stage using cross-section curve"

@@ -1,4 +1,4 @@
-' Jobs 5 and 7: per sys_sample_code group of Flow Measurement, interval flows, the velocity average and
+' Per sys_sample_code group of Flow Measurement, interval flows, the velocity average and
 ' the flow total written to Flow; and sys_sample_code made from location and date.
 Public Class FlowMeasurementLoadTests
     Private Const Conversions As String = "insert into rt_unit_conversion_factor values ('ft/s', 'm/s', 0.3048), ('ft3/s', 'm3/s', 0.0283168);"

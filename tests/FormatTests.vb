@@ -1,6 +1,6 @@
 Imports System.IO
 
-' Job 1: the EDD format QuareRex, its typed tables, rows and row events, written to XML and read back.
+' The EDD format QuareRex, its typed tables, rows and row events, written to XML and read back.
 Public Class FormatTests
     <Fact>
     Public Sub TypedRowsOfEveryTableGoThroughXml()

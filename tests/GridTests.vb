@@ -1,4 +1,4 @@
-' Job 8: after a cell of the EZEDD grid is edited, dependent cells re-show their errors, and a picked
+' After a cell of the EZEDD grid is edited, dependent cells re-show their errors, and a picked
 ' Cas_Rn fills Chemical_Name.
 Public Class GridTests
     Private ReadOnly host As New Host("insert into rt_sample_type values ('N', 'N'), ('FD', 'Y');")

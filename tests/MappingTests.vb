@@ -1,4 +1,4 @@
-' Job 9: the functions the host calls per EDD row while the EDD is mapped to database tables.
+' The functions the host calls per EDD row while the EDD is mapped to database tables.
 Public Class MappingTests
     Private Const Surveys As String = "insert into dt_survey values (1, 10, 'POND-A', 'BATHY', '2026-05-01 00:00:00'), (2, 20, 'POND-A', 'BATHY', '2026-05-01 00:00:00');" &
         "insert into dt_survey_observ values (100, 1, 10, '7', 'DEEP'), (101, 1, 10, '8', null), (200, 2, 20, '9', null);"

@@ -1,4 +1,4 @@
-' Job 6: the sample checks on the QuareRex table as its values change.
+' The sample checks on the QuareRex table as its values change.
 Public Class SampleCheckTests
     Private Const SampleTypes As String = "insert into rt_sample_type values ('N', 'N'), ('FD', 'Y');"
 

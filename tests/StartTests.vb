@@ -1,6 +1,6 @@
 Imports EarthSoft.EDP
 
-' Jobs 2 and 3: the start as the host does it, and the handler's error messages.
+' The start as the host does it, and the handler's error messages.
 Public Class StartTests
     <Fact>
     Public Sub StartDisablesErr70AndHooksTheMainTable()
