@@ -323,6 +323,8 @@ Public Class QuareRexHandler
             Else
                 instantFlow = sumF
             End If
+            ' A volumetric flow is a rate: for example, flow unit "L" and interval unit "s" give "L/s".
+            Dim instantFlowUnit As String = If(flow_method.ToLower.Contains("volumetric"), flowUnit & "/" & rows(0)("interval_unit").ToString, flowUnit)
 
             If Not f Is Nothing Then
                 'Overwrite data if it is possible to populate but do not overwrite any vital columns (interval_flow) if we cannot calculate the corresponding data (velocity)
@@ -335,7 +337,6 @@ Public Class QuareRexHandler
                     If hasF AndAlso Not has_Errors_F Then
                         ' An entered instant_flow is never overwritten. The calculated value is
                         ' only recorded in remark for comparison.
-                        Dim instantFlowUnit As String = If(flow_method.ToLower.Contains("volumetric"), flowUnit & "/" & rows(0)("interval_unit").ToString, flowUnit)
                         If f.IsNull("instant_flow") Then
                             f("instant_flow") = Math.Round(instantFlow, 3)
                             f("instant_flow_unit") = instantFlowUnit
@@ -434,12 +435,7 @@ Public Class QuareRexHandler
                 If hasF Then
                     If Not has_Errors_F Then
                         r("instant_flow") = Math.Round(instantFlow, 3)
-                        If flow_method.ToLower.Contains("volumetric") Then
-                            ' For example, flow unit "L" and interval unit "s" give "L/s".
-                            r("instant_flow_unit") = flowUnit & "/" & rows(0)("interval_unit").ToString
-                        Else
-                            r("instant_flow_unit") = flowUnit
-                        End If
+                        r("instant_flow_unit") = instantFlowUnit
                         r("remark") = "EDP populated instant_flow"
                     Else
                         ' When an aggregate fails, its error message is stored in place of the
